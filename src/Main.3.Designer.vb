@@ -1,0 +1,56 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Group_Card_Edit As System.Windows.Forms.Panel
+    Friend WithEvents Group_Card_View As System.Windows.Forms.Panel
+    Friend WithEvents Group_Card_cmdEdit As System.Windows.Forms.Button
+    Friend WithEvents Group_Card_cmdView As System.Windows.Forms.Button
+    Friend WithEvents Group_Card_Edit_txtContent As System.Windows.Forms.RichTextBox
+    Friend WithEvents Group_Card_Edit_txtInformation As System.Windows.Forms.RichTextBox
+    Friend WithEvents Group_Card_Edit_pnlImage As System.Windows.Forms.Panel
+    Friend WithEvents Group_Card_Edit_txtTitle As System.Windows.Forms.TextBox
+    Friend WithEvents Group_Card_View_picImage As System.Windows.Forms.PictureBox
+    Friend WithEvents Group_Card_View_lblContent As System.Windows.Forms.Label
+    Friend WithEvents Group_Card_View_lblInformation As System.Windows.Forms.Label
+    Friend WithEvents Group_Card_View_lblTitle As System.Windows.Forms.Label
+    Friend WithEvents Group_Card_Edit_cmdReset As System.Windows.Forms.Button
+    Friend WithEvents Group_Card_Edit_cmdBrowse As System.Windows.Forms.Button
+    Friend WithEvents ImageFinder As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Thumb As System.Windows.Forms.Panel
+    Friend WithEvents Watcher As System.Windows.Forms.Timer
+    Friend WithEvents Group_Subjects_Caption As System.Windows.Forms.GroupBox
+    Friend WithEvents Group_Subjects_Caption_lblTitle As System.Windows.Forms.Label
+    Friend WithEvents Group_Subjects_Caption_lblInformation As System.Windows.Forms.Label
+    Friend WithEvents Group_Subjects_Caption_cmdClose As System.Windows.Forms.Button
+    Friend WithEvents Group_Subjects_Caption_cmdOpen As System.Windows.Forms.Button
+    Friend WithEvents Group_Users_Caption As System.Windows.Forms.GroupBox
+    Friend WithEvents Group_Users_Caption_cmdOpen As System.Windows.Forms.Button
+    Friend WithEvents Group_Users_Caption_lblTitle As System.Windows.Forms.Label
+    Friend WithEvents Group_Users_Caption_lblInformation As System.Windows.Forms.Label
+    Friend WithEvents Group_Users_Caption_cmdClose As System.Windows.Forms.Button
+    Friend WithEvents Group_Cards_Caption As System.Windows.Forms.GroupBox
+    Friend WithEvents Group_Cards_Caption_cmdOpen As System.Windows.Forms.Button
+    Friend WithEvents Group_Cards_Caption_lblTitle As System.Windows.Forms.Label
+    Friend WithEvents Group_Cards_Caption_lblInformation As System.Windows.Forms.Label
+    Friend WithEvents Group_Cards_Caption_cmdClose As System.Windows.Forms.Button
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents Group_Loading_Information_lblInfo As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Context_User_Refresh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Context_Subject_Refresh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Context_Cards_Rename As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Context_Cards_Refresh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Group_Card_Edit_Picture As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuZoom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Context_Image_Style As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuCenter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStretch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLargerImage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPreview As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,510 @@
+Imports System.IO
+Partial Public Class Main
+    Inherits Form
+
+    ''' <summary>
+    ''' Lists one entry per subject folder of CurrentUser. A user with no subject folders gets a
+    ''' single placeholder item.
+    ''' </summary>
+    Private Sub RefreshSubjects()
+        Try
+            'Load Subjects
+            Dim info As System.IO.DirectoryInfo
+            ' Hidden first so a caption for the old selection does not stay on screen after the
+            ' list is rebuilt.
+            Group_Subjects_Caption.Visible = False
+            ' If this throws, the Catch skips the Clear below, so the list keeps its previous
+            ' items.
+            Dim paths = System.IO.Directory.GetDirectories("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/")
+            Group_Subjects_Library.Items.Clear()
+            For Each path In paths
+                info = New System.IO.DirectoryInfo(path)
+                Group_Subjects_Library.Items.Add((info.Name))
+            Next
+            ' The placeholder text must match the strings compared in AccessSubjects and
+            ' RenameSubject.
+            If Group_Subjects_Library.Items.Count = 0 Then
+                Group_Subjects_Library.Items.Add("(There Are No Subjects)")
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub AccessSubjects()
+        If Group_Subjects_Library.Text = "(There Are No Subjects)" Or Group_Subjects_Library.Text = "" Then
+            LoadSubjectCreation()
+        Else
+            CurrentSubject = Group_Subjects_Library.Text
+            OpenCards()
+        End If
+    End Sub
+    Private Sub RenameSubject()
+        Dim NewName As String
+        Try
+            If Group_Subjects_Library.Text = "(There Are No Subjects)" Or Group_Subjects_Library.Text = "" Then
+            Else
+                NewName = InputBox("Please Enter A New Name For Your Subject: " & Group_Subjects_Library.Text, "Rename Subject To")
+                ' InputBox returns an empty string when cancelled, so this is also the only way
+                ' out of the retry in the Catch below.
+                If NewName = "" Then Exit Sub
+                ' The copy runs before the delete, so the old folder is only removed once the copy
+                ' has returned without error.
+                My.Computer.FileSystem.CopyDirectory("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & Group_Subjects_Library.Text, "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & NewName)
+                System.IO.Directory.Delete("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & Group_Subjects_Library.Text, True)
+                RefreshSubjects()
+            End If
+        Catch ex As Exception
+            MsgBox("That Name Is Not Valid")
+            ' Asks again after a failure, repeating until the rename succeeds or the input is
+            ' empty.
+            RenameSubject()
+        End Try
+    End Sub
+    Private Sub LoadCardsCreation()
+        ' 3 makes ClickClose return to the cards screen.
+        CurrentCreation = 3
+        OpenCreation()
+        Group_Creation_Cards.BringToFront()
+        Group_Creation_Cards_txtName.Focus()
+    End Sub
+    Private Sub CreateCard()
+        Try
+            ' Windows accepts / and \ mixed, so this is the same folder as the paths built with /
+            ' elsewhere.
+            My.Computer.FileSystem.CreateDirectory("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text)
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text & "/Title.txt", Group_Creation_Cards_txtName.Text, True)
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text & "/Info.txt", "Card Info", True)
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text & "/Content.txt", "Card Content", True)
+            ' An empty Image.txt means no image, and GetImage then shows Thumb's background.
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text & "/Image.txt", "", True)
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text & "/Accessed.txt", Date.Today, True)
+            ' This text must match a Case in GetImageStyle exactly, or the layout is not applied.
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text & "/Style.txt", "ImageLayout.Zoom", True)
+            ' Only reached if every file was written. A failed create leaves CurrentCard unchanged
+            ' and does not open a card.
+            CurrentCard = Group_Creation_Cards_txtName.Text
+            OpenCard()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub DeleteCard()
+        ' Passing True removes the card folder together with all its files.
+        System.IO.Directory.Delete("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Cards_Library.Text, True)
+        RefreshCards()
+    End Sub
+    Private Sub RefreshCards()
+        Try
+            'Load Cards
+            Dim info As System.IO.DirectoryInfo
+            Group_Cards_Caption.Visible = False
+            Dim paths = System.IO.Directory.GetDirectories("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject)
+            Group_Cards_Library.Items.Clear()
+            For Each path In paths
+                info = New System.IO.DirectoryInfo(path)
+                Group_Cards_Library.Items.Add((info.Name))
+            Next
+            ' The placeholder text must match the strings compared in AccessCards and RenameCard.
+            If Group_Cards_Library.Items.Count = 0 Then
+                Group_Cards_Library.Items.Add("(There Are No Cards)")
+            End If
+            If CurrentCard = "" Then
+                Group_Card.Text = "Current Card: None"
+            Else
+                Group_Card.Text = "Current Card: " & CurrentCard
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Sub AccessCards()
+        If Group_Cards_Library.Text = "(There Are No Cards)" Or Group_Cards_Library.Text = "" Then
+            LoadCardsCreation()
+        Else
+            CurrentCard = Group_Cards_Library.Text
+            OpenCard()
+        End If
+    End Sub
+    Private Sub RenameCard()
+        Dim NewName As String
+        Try
+            If Group_Cards_Library.Text = "(There Are No Cards)" Or Group_Cards_Library.Text = "" Then
+            Else
+                NewName = InputBox("Please Enter A New Name For Your Card: " & Group_Cards_Library.Text, "Rename Card To")
+                ' As in RenameSubject, empty input is the only way out of the retry in the Catch.
+                If NewName = "" Then Exit Sub
+                ' The copy runs before the delete, so the old card folder is only removed after
+                ' the copy returned without error.
+                My.Computer.FileSystem.CopyDirectory("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Cards_Library.Text, "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & NewName)
+                System.IO.Directory.Delete("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Cards_Library.Text, True)
+                RefreshCards()
+            End If
+        Catch ex As Exception
+            MsgBox("That Name Is Not Valid")
+            RenameCard()
+        End Try
+    End Sub
+    ''' <summary>
+    ''' All steps share one Try, so a failure in any Get call skips UpdateCard and the Accessed.txt
+    ''' update.
+    ''' </summary>
+    Private Sub LoadCard()
+        Try
+            GetTitle()
+            GetInfo()
+            GetContent()
+            GetImage()
+            ' This runs after GetImage, so the stored layout overrides the Zoom layout that
+            ' GetImage sets when an image loads.
+            GetImageStyle()
+            ' UpdateCard copies CardImage into SelectedImage, so it must run after all the Get
+            ' calls. SaveImage writes SelectedImage back, so this value is what a save stores
+            ' unless it is changed in between.
+            UpdateCard()
+            ' WriteAllText is called with append set to True, so the old file is deleted first.
+            ' Otherwise each load would add another date to the end instead of replacing it.
+            My.Computer.FileSystem.DeleteFile("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Accessed.txt")
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Accessed.txt", Date.Today, True)
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub UpdateCard()
+        Group_Card_Edit_txtTitle.Text = CardTitle
+        Group_Card_View_lblTitle.Text = CardTitle
+        Group_Card_Edit_txtInformation.Text = CardInfo
+        Group_Card_View_lblInformation.Text = CardInfo
+        Group_Card_Edit_txtContent.Text = CardContent
+        Group_Card_View_lblContent.Text = CardContent
+        SelectedImage = CardImage
+    End Sub
+    Private Sub GetTitle()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Title.txt"
+        Dim StreamReader As New StreamReader(FileName)
+        Dim Contents As String
+        Contents = StreamReader.ReadToEnd
+        StreamReader.Close()
+        CardTitle = Contents
+    End Sub
+    Private Sub GetInfo()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Info.txt"
+        Dim StreamReader As New StreamReader(FileName)
+        Dim Contents As String
+        Contents = StreamReader.ReadToEnd
+        StreamReader.Close()
+        CardInfo = Contents
+    End Sub
+    Private Sub GetContent()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Content.txt"
+        Dim StreamReader As New StreamReader(FileName)
+        Dim Contents As String
+        Contents = StreamReader.ReadToEnd
+        StreamReader.Close()
+        CardContent = Contents
+    End Sub
+    Private Sub GetImage()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Image.txt"
+        Dim StreamReader As New StreamReader(FileName)
+        Dim Contents As String
+        Contents = StreamReader.ReadToEnd
+        StreamReader.Close()
+        CardImage = Contents
+        ' An empty path shows the default image.
+        If CardImage = "" Then
+            Group_Card_View_picImage.BackgroundImage = Thumb.BackgroundImage
+        Else
+            Try
+                ' If the file cannot be loaded as an image, the Catch resets the view to the
+                ' default and clears the stored path.
+                Group_Card_View_picImage.BackgroundImage = Image.FromFile(CardImage)
+                Group_Card_View_picImage.BackgroundImageLayout = ImageLayout.Zoom
+            Catch ex As Exception
+                MsgBox("There is an Issue With Your Image, Reverting Back to Default")
+                Group_Card_View_picImage.BackgroundImage = Thumb.BackgroundImage
+                ' Clearing the stored path means the next load shows the default image without
+                ' this message. The delete comes first because the write below appends.
+                My.Computer.FileSystem.DeleteFile("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Image.txt")
+                My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Image.txt", "", True)
+
+            End Try
+
+        End If
+    End Sub
+    Private Sub GetImageStyle()
+        Try
+            FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Style.txt"
+            Dim StreamReader As New StreamReader(FileName)
+            Dim Contents As String
+            Contents = StreamReader.ReadToEnd
+            StreamReader.Close()
+            CardStyle = Contents
+            ' An empty style falls back to Zoom, the same as the default CreateCard writes.
+            If CardStyle = "" Then
+                Group_Card_Edit_Picture.BackgroundImageLayout = ImageLayout.Zoom
+                Group_Card_View_picImage.BackgroundImageLayout = ImageLayout.Zoom
+            Else
+                ' A value matching none of these four strings leaves both layouts as they were.
+                ' The strings must match what CreateCard writes to Style.txt.
+                Select Case CardStyle
+                    Case "ImageLayout.Zoom"
+                        Group_Card_Edit_Picture.BackgroundImageLayout = ImageLayout.Zoom
+                        Group_Card_View_picImage.BackgroundImageLayout = ImageLayout.Zoom
+                    Case "ImageLayout.Tile"
+                        Group_Card_Edit_Picture.BackgroundImageLayout = ImageLayout.Tile
+                        Group_Card_View_picImage.BackgroundImageLayout = ImageLayout.Tile
+                    Case "ImageLayout.Center"
+                        Group_Card_Edit_Picture.BackgroundImageLayout = ImageLayout.Center
+                        Group_Card_View_picImage.BackgroundImageLayout = ImageLayout.Center
+                    Case "ImageLayout.Stretch"
+                        Group_Card_Edit_Picture.BackgroundImageLayout = ImageLayout.Stretch
+                        Group_Card_View_picImage.BackgroundImageLayout = ImageLayout.Stretch
+                End Select
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub SaveCard()
+        SaveTitle()
+        SaveInfo()
+        SaveContent()
+        SaveImage()
+        ' Rereading after the writes makes the view labels show what was stored. Style.txt is not
+        ' written here and keeps its value.
+        LoadCard()
+    End Sub
+    Private Sub SaveTitle()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Title.txt"
+        ' A StreamWriter opened with only a path overwrites the file, unlike the appending
+        ' WriteAllText calls.
+        Dim StreamWriter As New StreamWriter(FileName)
+        StreamWriter.Write(Group_Card_Edit_txtTitle.Text)
+        StreamWriter.Close()
+    End Sub
+    Private Sub SaveInfo()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Info.txt"
+        Dim StreamWriter As New StreamWriter(FileName)
+        StreamWriter.Write(Group_Card_Edit_txtInformation.Text)
+        StreamWriter.Close()
+    End Sub
+    Private Sub SaveContent()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Content.txt"
+        Dim StreamWriter As New StreamWriter(FileName)
+        StreamWriter.Write(Group_Card_Edit_txtContent.Text)
+        StreamWriter.Close()
+    End Sub
+    Private Sub SaveImage()
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Image.txt"
+        Dim StreamWriter As New StreamWriter(FileName)
+        StreamWriter.Write(SelectedImage)
+        StreamWriter.Close()
+    End Sub
+    Private Sub ClickClose()
+        ' The code treats the panel at X = 0 as the active screen. These are separate Ifs, so each
+        ' later check sees the positions after any earlier Open call has moved the panels.
+        If Group_Users.Location.X = 0 Then
+            Application.Exit()
+        End If
+        If Group_Subjects.Location.X = 0 Then
+            OpenUsers()
+        End If
+        If Group_Creation.Location.X = 0 Then
+            ' CurrentCreation records which screen opened the creation panel. 1 returns to users,
+            ' 2 to subjects and 3 to cards.
+            Select Case CurrentCreation
+                Case Is = 1
+                    OpenUsers()
+                Case Is = 2
+                    OpenSubjects()
+                Case Is = 3
+                    OpenCards()
+            End Select
+        End If
+        If Group_Cards.Location.X = 0 Then
+            OpenSubjects()
+        End If
+        If Group_Card.Location.X = 0 Then
+            OpenCards()
+        End If
+        Try
+            ' Any exception from closing ImageExpanded is ignored.
+            ImageExpanded.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub ClickNew()
+        If Group_Users.Location.X = 0 Then
+            LoadUserCreation()
+        End If
+        If Group_Subjects.Location.X = 0 Then
+            LoadSubjectCreation()
+        End If
+        If Group_Cards.Location.X = 0 Then
+            LoadCardsCreation()
+        End If
+    End Sub
+    Private Sub ClickOpen()
+        If Group_Users.Location.X = 0 Then
+            AccessUser()
+        End If
+        If Group_Subjects.Location.X = 0 Then
+            AccessSubjects()
+        End If
+        If Group_Cards.Location.X = 0 Then
+            AccessCards()
+        End If
+        If Group_Card.Location.X = 0 Then
+            ' Reloading puts the stored text into the edit boxes, so editing starts from what is
+            ' on disk.
+            LoadCard()
+            Group_Card_Edit.BringToFront()
+            Group_Card_cmdView.BringToFront()
+        End If
+    End Sub
+    Private Sub ClickSave()
+        If Group_Card.Location.X = 0 Then
+            SaveCard()
+            LoadCard()
+            Group_Card_View.BringToFront()
+            Group_Card_cmdEdit.BringToFront()
+        End If
+    End Sub
+    Private Sub ClickUndo()
+        If Group_Users.Location.X = 0 Then
+        End If
+        If Group_Subjects.Location.X = 0 Then
+        End If
+        If Group_Loading.Location.X = 0 Then
+        End If
+        If Group_Creation.Location.X = 0 Then
+        End If
+        If Group_Cards.Location.X = 0 Then
+        End If
+        If Group_Card.Location.X = 0 Then
+        End If
+    End Sub
+    Private Sub ClickRedo()
+        If Group_Users.Location.X = 0 Then
+        End If
+        If Group_Subjects.Location.X = 0 Then
+        End If
+        If Group_Loading.Location.X = 0 Then
+        End If
+        If Group_Creation.Location.X = 0 Then
+        End If
+        If Group_Cards.Location.X = 0 Then
+        End If
+        If Group_Card.Location.X = 0 Then
+        End If
+    End Sub
+    Private Sub ClickCopy()
+        If Group_Users.Location.X = 0 Then
+            CopyUser()
+        End If
+        If Group_Subjects.Location.X = 0 Then
+            CopySubject()
+        End If
+        If Group_Cards.Location.X = 0 Then
+            CopyCard()
+        End If
+        If Group_Card.Location.X = 0 Then
+            CopyText()
+        End If
+    End Sub
+    Private Sub ClickCut()
+        If Group_Card.Location.X = 0 Then
+            CutText()
+        End If
+    End Sub
+    Private Sub ClickPaste()
+        If Group_Card.Location.X = 0 Then
+            PasteText()
+        End If
+    End Sub
+    Private Sub ClickLogout()
+        If Group_Subjects.Location.X = 0 Then
+            OpenUsers()
+        End If
+        If Group_Creation.Location.X = 0 Then
+            OpenUsers()
+        End If
+        If Group_Cards.Location.X = 0 Then
+            OpenUsers()
+        End If
+        If Group_Card.Location.X = 0 Then
+            OpenUsers()
+        End If
+    End Sub
+    Private Sub ResetCreation()
+        Group_Creation_User_txtFirstName.Text = ""
+        Group_Creation_User_txtLastName.Text = ""
+        Group_Creation_User_txtUsername.Text = ""
+        Group_Creation_Subjects_txtName.Text = ""
+        Group_Creation_Subjects_txtNotes.Text = ""
+        Group_Creation_Cards_txtName.Text = ""
+    End Sub
+    Private Sub ClickDelete()
+        If Group_Users.Location.X = 0 Then
+            DeleteUser()
+        End If
+        If Group_Subjects.Location.X = 0 Then
+            DeleteSubject()
+        End If
+        If Group_Cards.Location.X = 0 Then
+            DeleteCard()
+        End If
+    End Sub
+    Private Sub ClickRename()
+        If Group_Users.Location.X = 0 Then
+            RenameUser()
+        End If
+        If Group_Subjects.Location.X = 0 Then
+            RenameSubject()
+        End If
+        If Group_Cards.Location.X = 0 Then
+            RenameCard()
+        End If
+    End Sub
+    Private Sub ClickRefresh()
+        RefreshUsers()
+        RefreshSubjects()
+        RefreshUsers()
+    End Sub
+    Private Sub SubjectCaption()
+        Try
+            FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & Group_Subjects_Library.Text & "/Subject Notes.txt"
+            Dim StreamReader As New StreamReader(FileName)
+            Dim Contents As String
+            Contents = StreamReader.ReadToEnd
+            StreamReader.Close()
+            ' "None" is treated like empty notes. A missing notes file also hides the caption
+            ' through the Catch.
+            If Contents = "" Or Contents = "None" Then
+                Group_Subjects_Caption.Visible = False
+            Else
+                Group_Subjects_Caption.Visible = True
+                Group_Subjects_Caption_lblInformation.Text = Contents
+                Group_Subjects_Caption_lblTitle.Text = Group_Subjects_Library.Text
+            End If
+        Catch ex As Exception
+            Group_Subjects_Caption.Visible = False
+        End Try
+    End Sub
+    Private Sub UserCaption()
+        Try
+            FileName = "C:/Veldetia/Revise/Users/" & Group_Users_Library.Text & "/Info/Creation.txt"
+            Dim StreamReader As New StreamReader(FileName)
+            Dim Contents As String
+            Contents = StreamReader.ReadToEnd
+            StreamReader.Close()
+            ' "None" is treated like an empty date. A missing Creation.txt hides the caption
+            ' through the Catch.
+            If Contents = "" Or Contents = "None" Then
+                Group_Users_Caption.Visible = False
+            Else
+                Group_Users_Caption.Visible = True
+                Group_Users_Caption_lblInformation.Text = "This account was created on the " & Contents
+                Group_Users_Caption_lblTitle.Text = Group_Users_Library.Text
+            End If
+        Catch ex As Exception
+            Group_Users_Caption.Visible = False
+        End Try
+    End Sub
+End Class
