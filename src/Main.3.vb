@@ -635,6 +635,32 @@ Partial Public Class Main
         End Try
     End Sub
 #End Region
+#Region "User Copy"
+    Private Sub CopyUser()
+        Try
+            If Group_Users_Library.Text = "(There Are No Users)" Or Group_Users_Library.Text = "" Then
+                Exit Sub
+            End If
+            Dim NewFirstName As String = InputBox("Please Enter The First Name: " & Group_Users_Library.Text, "Copy First Name To")
+            If NewFirstName = "" Then
+                Exit Sub
+            End If
+            Dim NewLastName As String = InputBox("Please Enter The Last Name: " & Group_Users_Library.Text, "Copy Last Name To")
+            If NewLastName = "" Then
+                Exit Sub
+            End If
+            ' The copy gets its own names and today's date; the original stays as it is.
+            My.Computer.FileSystem.CopyDirectory("C:/Veldetia/Revise/Users/" & Group_Users_Library.Text, "C:/Veldetia/Revise/Users/" & NewFirstName & " " & NewLastName)
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & NewFirstName & " " & NewLastName & "/Info/Creation.txt", DateTime.Today, False)
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & NewFirstName & " " & NewLastName & "/Info/FirstName.txt", NewFirstName, False)
+            My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & NewFirstName & " " & NewLastName & "/Info/LastName.txt", NewLastName, False)
+            Call RefreshUsers()
+        Catch ex As Exception
+            MsgBox("Please Try Again")
+            CopyUser()
+        End Try
+    End Sub
+#End Region
 #End Region
 #End Region
 #Region "Subject Creation"

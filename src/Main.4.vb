@@ -60,6 +60,21 @@ Partial Public Class Main
             RenameSubject()
         End Try
     End Sub
+    Private Sub CopySubject()
+        Dim NewName As String
+        Try
+            If Group_Subjects_Library.Text = "(There Are No Subjects)" Or Group_Subjects_Library.Text = "" Then
+            Else
+                NewName = InputBox("Please Enter A Name For The Copy Of Your Subject: " & Group_Subjects_Library.Text, "Copy Subject To")
+                If NewName = "" Then Exit Sub
+                My.Computer.FileSystem.CopyDirectory("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & Group_Subjects_Library.Text, "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & NewName)
+                RefreshSubjects()
+            End If
+        Catch ex As Exception
+            MsgBox("That Name Is Not Valid")
+            CopySubject()
+        End Try
+    End Sub
     Private Sub LoadCardsCreation()
         ' 3 makes ClickClose return to the cards screen.
         CurrentCreation = 3
@@ -141,6 +156,21 @@ Partial Public Class Main
         Catch ex As Exception
             MsgBox("That Name Is Not Valid")
             RenameCard()
+        End Try
+    End Sub
+    Private Sub CopyCard()
+        Dim NewName As String
+        Try
+            If Group_Cards_Library.Text = "(There Are No Cards)" Or Group_Cards_Library.Text = "" Then
+            Else
+                NewName = InputBox("Please Enter A Name For The Copy Of Your Card: " & Group_Cards_Library.Text, "Copy Card To")
+                If NewName = "" Then Exit Sub
+                My.Computer.FileSystem.CopyDirectory("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Cards_Library.Text, "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & NewName)
+                RefreshCards()
+            End If
+        Catch ex As Exception
+            MsgBox("That Name Is Not Valid")
+            CopyCard()
         End Try
     End Sub
     ''' <summary>
@@ -507,4 +537,146 @@ Partial Public Class Main
             Group_Users_Caption.Visible = False
         End Try
     End Sub
+    Private Sub CardCaption()
+        Try
+            FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Cards_Library.Text & "/Info.txt"
+            Dim StreamReader As New StreamReader(FileName)
+            Dim Contents As String
+            Contents = StreamReader.ReadToEnd
+            StreamReader.Close()
+            If Contents = "" Or Contents = "None" Then
+                Group_Cards_Caption.Visible = False
+            Else
+                Group_Cards_Caption.Visible = True
+                Group_Cards_Caption_lblInformation.Text = Contents
+                Group_Cards_Caption_lblTitle.Text = Group_Cards_Library.Text
+            End If
+        Catch ex As Exception
+            Group_Cards_Caption.Visible = False
+        End Try
+    End Sub
+#Region "Toolbar And Menus"
+    Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click, mnuNew.Click
+        ClickNew()
+    End Sub
+    Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click, mnuOpen.Click
+        ClickOpen()
+    End Sub
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click, mnuSave.Click
+        ClickSave()
+    End Sub
+    Private Sub cmdUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUndo.Click, mnuUndo.Click
+        ClickUndo()
+    End Sub
+    Private Sub cmdRedo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRedo.Click, mnuRedo.Click
+        ClickRedo()
+    End Sub
+    Private Sub cmdCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopy.Click, mnuCopy.Click
+        ClickCopy()
+    End Sub
+    Private Sub cmdCut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCut.Click, mnuCut.Click
+        ClickCut()
+    End Sub
+    Private Sub cmdPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPaste.Click, mnuPaste.Click
+        ClickPaste()
+    End Sub
+    Private Sub cmdRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRename.Click
+        ClickRename()
+    End Sub
+    Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
+        ClickDelete()
+    End Sub
+    Private Sub cmdLogout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLogout.Click, mnuLogout.Click
+        ClickLogout()
+    End Sub
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
+        ClickClose()
+    End Sub
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Application.Exit()
+    End Sub
+#End Region
+#Region "Users"
+    Private Sub Context_User_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_User_New.Click
+        LoadUserCreation()
+    End Sub
+    Private Sub Context_User_Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_User_Open.Click, Group_Users_Caption_cmdOpen.Click, Group_Users_Library.DoubleClick
+        AccessUser()
+    End Sub
+    Private Sub Context_User_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_User_Edit.Click
+        RenameUser()
+    End Sub
+    Private Sub Context_User_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_User_Delete.Click
+        DeleteUser()
+    End Sub
+    Private Sub Context_User_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_User_Refresh.Click
+        RefreshUsers()
+    End Sub
+    Private Sub Group_Users_Library_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Users_Library.Click
+        UserCaption()
+    End Sub
+    Private Sub Group_Users_Caption_cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Users_Caption_cmdClose.Click
+        Group_Users_Caption.Visible = False
+    End Sub
+#End Region
+#Region "Subjects"
+    Private Sub Context_Subject_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_Subject_New.Click
+        LoadSubjectCreation()
+    End Sub
+    Private Sub Context_Subject_Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_Subject_Open.Click, Group_Subjects_Caption_cmdOpen.Click, Group_Subjects_Library.DoubleClick
+        AccessSubjects()
+    End Sub
+    Private Sub Context_Subject_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_Subject_Edit.Click
+        RenameSubject()
+    End Sub
+    Private Sub Context_Subject_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_Subject_Delete.Click
+        DeleteSubject()
+    End Sub
+    Private Sub Context_Subject_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_Subject_Refresh.Click
+        RefreshSubjects()
+    End Sub
+    Private Sub Group_Subjects_Library_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Subjects_Library.Click
+        SubjectCaption()
+    End Sub
+    Private Sub Group_Subjects_Caption_cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Subjects_Caption_cmdClose.Click
+        Group_Subjects_Caption.Visible = False
+    End Sub
+#End Region
+#Region "Cards"
+    Private Sub mnuNewCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNewCard.Click
+        LoadCardsCreation()
+    End Sub
+    Private Sub mnuOpenCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpenCard.Click, Group_Cards_Caption_cmdOpen.Click, Group_Cards_Library.DoubleClick
+        AccessCards()
+    End Sub
+    Private Sub Context_Cards_Rename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_Cards_Rename.Click
+        RenameCard()
+    End Sub
+    Private Sub mnuDeleteCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteCard.Click
+        DeleteCard()
+    End Sub
+    Private Sub Context_Cards_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Context_Cards_Refresh.Click
+        RefreshCards()
+    End Sub
+    Private Sub Group_Cards_Library_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Cards_Library.Click
+        CardCaption()
+    End Sub
+    Private Sub Group_Cards_Caption_cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Cards_Caption_cmdClose.Click
+        Group_Cards_Caption.Visible = False
+    End Sub
+#End Region
+#Region "Creation"
+    Private Sub Group_Creation_User_cmdCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Creation_User_cmdCreate.Click
+        CreateUser()
+    End Sub
+    Private Sub Group_Creation_Subjects_cmdCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Creation_Subjects_cmdCreate.Click
+        CreateSubject()
+    End Sub
+    Private Sub Group_Creation_Cards_cmdCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Creation_Cards_cmdCreate.Click
+        CreateCard()
+    End Sub
+    Private Sub Group_Creation_User_cmdReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Creation_User_cmdReset.Click, Group_Creation_Subjects_cmdReset.Click, Group_Creation_Cards_cmdReset.Click
+        ResetCreation()
+    End Sub
+#End Region
 End Class
