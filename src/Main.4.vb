@@ -320,6 +320,17 @@ Partial Public Class Main
         StreamWriter.Write(Group_Card_Edit_txtContent.Text)
         StreamWriter.Close()
     End Sub
+    ''' <summary>
+    ''' Writes the text that GetImageStyle reads back, such as "ImageLayout.Zoom".
+    ''' </summary>
+    Private Sub SaveImageStyle(ByVal Style As ImageLayout)
+        Group_Card_Edit_Picture.BackgroundImageLayout = Style
+        Group_Card_View_picImage.BackgroundImageLayout = Style
+        FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Style.txt"
+        Dim StreamWriter As New StreamWriter(FileName)
+        StreamWriter.Write("ImageLayout." & Style.ToString)
+        StreamWriter.Close()
+    End Sub
     Private Sub SaveImage()
         FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Image.txt"
         Dim StreamWriter As New StreamWriter(FileName)
@@ -408,6 +419,9 @@ Partial Public Class Main
         If Group_Cards.Location.X = 0 Then
         End If
         If Group_Card.Location.X = 0 Then
+            If TypeOf ActiveControl Is TextBoxBase Then
+                CType(ActiveControl, TextBoxBase).Undo()
+            End If
         End If
     End Sub
     Private Sub ClickRedo()
@@ -422,6 +436,10 @@ Partial Public Class Main
         If Group_Cards.Location.X = 0 Then
         End If
         If Group_Card.Location.X = 0 Then
+            ' Only the rich text boxes keep a redo; the title box has none.
+            If TypeOf ActiveControl Is RichTextBox Then
+                CType(ActiveControl, RichTextBox).Redo()
+            End If
         End If
     End Sub
     Private Sub ClickCopy()
@@ -446,6 +464,25 @@ Partial Public Class Main
     Private Sub ClickPaste()
         If Group_Card.Location.X = 0 Then
             PasteText()
+        End If
+    End Sub
+    ''' <summary>
+    ''' These act on the card's edit box that has the focus, through Main's own Clipboard string.
+    ''' </summary>
+    Private Sub CopyText()
+        If TypeOf ActiveControl Is TextBoxBase Then
+            Clipboard = CType(ActiveControl, TextBoxBase).SelectedText
+        End If
+    End Sub
+    Private Sub CutText()
+        If TypeOf ActiveControl Is TextBoxBase Then
+            CopyText()
+            CType(ActiveControl, TextBoxBase).SelectedText = ""
+        End If
+    End Sub
+    Private Sub PasteText()
+        If TypeOf ActiveControl Is TextBoxBase Then
+            CType(ActiveControl, TextBoxBase).SelectedText = Clipboard
         End If
     End Sub
     Private Sub ClickLogout()
@@ -559,10 +596,10 @@ Partial Public Class Main
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click, mnuNew.Click
         ClickNew()
     End Sub
-    Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click, mnuOpen.Click
+    Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click, mnuOpen.Click, Group_Card_cmdEdit.Click, mnuEdit.Click
         ClickOpen()
     End Sub
-    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click, mnuSave.Click
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click, mnuSave.Click, Group_Card_cmdView.Click
         ClickSave()
     End Sub
     Private Sub cmdUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUndo.Click, mnuUndo.Click
@@ -677,6 +714,38 @@ Partial Public Class Main
     End Sub
     Private Sub Group_Creation_User_cmdReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Creation_User_cmdReset.Click, Group_Creation_Subjects_cmdReset.Click, Group_Creation_Cards_cmdReset.Click
         ResetCreation()
+    End Sub
+#End Region
+#Region "Card"
+    Private Sub mnuPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPreview.Click
+        Group_Card_View.BringToFront()
+        Group_Card_cmdEdit.BringToFront()
+    End Sub
+    Private Sub Group_Card_Edit_cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Card_Edit_cmdBrowse.Click
+        If ImageFinder.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            SelectedImage = ImageFinder.FileName
+            Group_Card_Edit_Picture.BackgroundImage = Image.FromFile(SelectedImage)
+        End If
+    End Sub
+    Private Sub Group_Card_Edit_cmdReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Card_Edit_cmdReset.Click
+        SelectedImage = ""
+        Group_Card_Edit_Picture.BackgroundImage = Thumb.BackgroundImage
+    End Sub
+    Private Sub mnuCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCenter.Click
+        SaveImageStyle(ImageLayout.Center)
+    End Sub
+    Private Sub mnuStretch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStretch.Click
+        SaveImageStyle(ImageLayout.Stretch)
+    End Sub
+    Private Sub mnuTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTile.Click
+        SaveImageStyle(ImageLayout.Tile)
+    End Sub
+    Private Sub mnuZoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuZoom.Click
+        SaveImageStyle(ImageLayout.Zoom)
+    End Sub
+    Private Sub Group_Card_View_picImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Group_Card_View_picImage.Click, mnuLargerImage.Click
+        ImageExpanded.Picture.BackgroundImage = Group_Card_View_picImage.BackgroundImage
+        ImageExpanded.Show()
     End Sub
 #End Region
 End Class
