@@ -85,8 +85,10 @@ Public Class CardTests
         Form.cmdClose.PerformClick()
         Assert.True(Expanded.IsDisposed)
         Form.mnuLargerImage.PerformClick()
-        Assert.Single(Application.OpenForms.OfType(Of ImageExpanded))
-        Application.OpenForms.OfType(Of ImageExpanded).Single().cmdClose.PerformClick()
+        Expanded = Application.OpenForms.OfType(Of ImageExpanded).Single()
+        Expanded.cmdZoom.PerformClick()
+        Assert.Equal(ImageLayout.Zoom, Expanded.Picture.BackgroundImageLayout)
+        Expanded.cmdClose.PerformClick()
         Assert.Empty(Application.OpenForms.OfType(Of ImageExpanded))
     End Sub
 

@@ -8,6 +8,7 @@ Public Class StartTests
         Assert.True(Directory.Exists(Revise("Settings")))
         Assert.True(Directory.Exists(Revise("Users")))
         Assert.Equal(480, Form.Group_Loading.Location.X)
+        Assert.Equal(100, Form.Group_Loading_Progress.Value)
         Assert.Equal(New Object() {"(There Are No Users)"}, Form.Group_Users_Library.Items.Cast(Of Object).ToArray())
         Assert.False(Form.cmdLogout.Enabled)
         Form.Dispose()
