@@ -114,7 +114,8 @@ Public MustInherit Class FormTest
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If Dialog.GetType().Assembly Is GetType(Main).Assembly Then Continue For
-            ' An InputBox has a text box; the open file dialog has the file name in a combo box.
+            ' An InputBox has a text box; the open file dialog has the file name in its second combo box
+            ' (the first is the file type).
             Dim Box As Control = Dialog.Controls.OfType(Of TextBox).Cast(Of Control).Concat(Dialog.Controls.OfType(Of ComboBox).Skip(1)).FirstOrDefault()
             If Box Is Nothing Then
                 Messages += 1
