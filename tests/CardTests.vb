@@ -29,12 +29,16 @@ Public Class CardTests
     <Fact>
     Public Sub BrowsedImageIsSavedAndShownAndResetClearsIt()
         Dim Card As String = AddCard("Quiz", "Card Info")
-        Dim Picture As String = Path.Combine(Folder, "picture.png")
+        ' Under Mono the dialog makes thumbnails of the images in the folder it opens, and closing it while
+        ' it does can hang. So it opens in the working folder, whatever an earlier run left in ~/.mono,
+        ' and the picture is kept in a folder of its own.
+        Dim Picture As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Folder, "Pictures")).FullName, "picture.png")
         Using Bitmap As New Bitmap(4, 4)
             Bitmap.Save(Picture, Imaging.ImageFormat.Png)
         End Using
         Open("Ada Lovelace", "Maths", "Quiz")
         Form.cmdOpen.PerformClick()
+        Form.ImageFinder.InitialDirectory = Folder
         Answer(Picture)
         Form.Group_Card_Edit_cmdBrowse.PerformClick()
         Assert.Equal(4, Form.Group_Card_Edit_Picture.BackgroundImage.Width)

@@ -111,22 +111,25 @@ Public MustInherit Class FormTest
         Next
     End Sub
 
+    ''' <summary>
+    ''' Answers the newest dialog. Its button is clicked after the tick, so that a later tick can close a
+    ''' message box that the click raises.
+    ''' </summary>
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
-        For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If Dialog.GetType().Assembly Is GetType(Main).Assembly Then Continue For
-            ' An InputBox has a text box; the open file dialog has the file name in its second combo box
-            ' (the first is the file type).
-            Dim Box As Control = Dialog.Controls.OfType(Of TextBox).Cast(Of Control).Concat(Dialog.Controls.OfType(Of ComboBox).Skip(1)).FirstOrDefault()
-            If Box Is Nothing Then
-                Messages += 1
-                Dialog.Close()
-            Else
-                Prompts += 1
-                Box.Text = If(Replies.Count > 0, Replies.Dequeue(), "")
-                Dim Accept As String = If(Box.Text = "", "Cancel", If(TypeOf Box Is TextBox, "OK", "Open"))
-                Dialog.Controls.OfType(Of Button).First(Function(B) B.Text = Accept).PerformClick()
-            End If
-        Next
+        Dim Dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.GetType().Assembly IsNot GetType(Main).Assembly)
+        If Dialog Is Nothing Then Return
+        ' An InputBox has a text box; the open file dialog has the file name in its second combo box
+        ' (the first is the file type).
+        Dim Box As Control = Dialog.Controls.OfType(Of TextBox).Cast(Of Control).Concat(Dialog.Controls.OfType(Of ComboBox).Skip(1)).FirstOrDefault()
+        If Box Is Nothing Then
+            Messages += 1
+            Dialog.Close()
+        Else
+            Prompts += 1
+            Box.Text = If(Replies.Count > 0, Replies.Dequeue(), "")
+            Dim Accept As String = If(Box.Text = "", "Cancel", If(TypeOf Box Is TextBox, "OK", "Open"))
+            Dialog.BeginInvoke(New MethodInvoker(AddressOf Dialog.Controls.OfType(Of Button).First(Function(B) B.Text = Accept).PerformClick))
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
