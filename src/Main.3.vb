@@ -550,6 +550,9 @@ Partial Public Class Main
 #Region "User Deletion"
     Private Sub DeleteUser()
         Try
+            If Group_Users_Library.Text = "(There Are No Users)" Or Group_Users_Library.Text = "" Then
+                Exit Sub
+            End If
             ' Deletes the whole profile folder, including all subjects and cards. On failure
             ' nothing is refreshed or reported.
             IO.Directory.Delete("C:\Veldetia\Revise\Users\" & Group_Users_Library.Text, True)
@@ -695,6 +698,7 @@ Partial Public Class Main
 #Region "Deletion Functions"
 #Region "Subject Deletion"
     Private Sub DeleteSubject()
+        If Group_Subjects_Library.Text = "(There Are No Subjects)" Or Group_Subjects_Library.Text = "" Then Exit Sub
         '//Delete The Directory
         IO.Directory.Delete("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & Group_Subjects_Library.Text, True)
         Call RefreshSubjects()

@@ -103,6 +103,7 @@ Partial Public Class Main
         End Try
     End Sub
     Private Sub DeleteCard()
+        If Group_Cards_Library.Text = "(There Are No Cards)" Or Group_Cards_Library.Text = "" Then Exit Sub
         ' Passing True removes the card folder together with all its files.
         System.IO.Directory.Delete("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Cards_Library.Text, True)
         RefreshCards()

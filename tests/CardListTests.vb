@@ -56,9 +56,11 @@ Public Class CardListTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheCard()
+    Public Sub DeleteRemovesTheCardButNoneWithNothingSelected()
         Dim Card As String = AddCard("Quiz", "Card Info")
         Open("Ada Lovelace", "Maths")
+        Form.mnuDeleteCard.PerformClick()
+        Assert.True(Directory.Exists(Card))
         Form.Group_Cards_Library.SelectedItem = "Quiz"
         Form.mnuDeleteCard.PerformClick()
         Assert.False(Directory.Exists(Card))

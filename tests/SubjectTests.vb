@@ -61,9 +61,11 @@ Public Class SubjectTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheSubject()
+    Public Sub DeleteRemovesTheSubjectButNoneWithNothingSelected()
         AddSubject("Algebra first")
         Open("Ada Lovelace")
+        Form.Context_Subject_Delete.PerformClick()
+        Assert.True(Directory.Exists(Revise("Users/Ada Lovelace/Subjects/Maths")))
         Form.Group_Subjects_Library.SelectedItem = "Maths"
         Form.Context_Subject_Delete.PerformClick()
         Assert.False(Directory.Exists(Revise("Users/Ada Lovelace/Subjects/Maths")))

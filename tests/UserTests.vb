@@ -79,9 +79,11 @@ Public Class UserTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheProfile()
+    Public Sub DeleteRemovesTheProfileButNoneWithNothingSelected()
         AddUser("Ada", "Lovelace")
         Start()
+        Form.cmdDelete.PerformClick()
+        Assert.True(Directory.Exists(Revise("Users/Ada Lovelace")))
         Form.Group_Users_Library.SelectedItem = "Ada Lovelace"
         Form.cmdDelete.PerformClick()
         Assert.False(Directory.Exists(Revise("Users/Ada Lovelace")))
