@@ -523,6 +523,10 @@ Partial Public Class Main
     Private Sub CreateUser()
         Dim ErrorGive As Exception
         Try
+            If My.Computer.FileSystem.DirectoryExists("C:/Veldetia/Revise/Users/" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text) Then
+                MsgBox("That Name Is Not Valid")
+                Exit Sub
+            End If
             '//Create The Root
             My.Computer.FileSystem.CreateDirectory("C:\Veldetia\Revise\Users\" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text)
             '//Create The Info Folder
@@ -531,8 +535,6 @@ Partial Public Class Main
             My.Computer.FileSystem.CreateDirectory("C:\Veldetia\Revise\Users\" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text & "\Subjects\")
             '//Create The User Files
             My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text & "\Info\FirstName.txt", Group_Creation_User_txtFirstName.Text, True)
-            ' WriteAllText appends here. If a profile folder with the same name already exists,
-            ' each Info file gains a second value.
             My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text & "\Info\LastName.txt", Group_Creation_User_txtLastName.Text, True)
             My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text & "\Info\UserName.txt", Group_Creation_User_txtUsername.Text, True)
             My.Computer.FileSystem.WriteAllText("C:\Veldetia\Revise\Users\" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text & "\Info\Creation.txt", DateTime.Today, True)
@@ -541,8 +543,9 @@ Partial Public Class Main
             '//Open Subjects
             OpenSubjects()
         Catch ex As Exception
-            ' On any failure the method stops quietly and the Creation panel stays open.
+            ' On any failure the user is told and the Creation panel stays open.
             ErrorGive = ex
+            MsgBox("Please Try Again")
             Exit Sub
         End Try
     End Sub
@@ -688,8 +691,10 @@ Partial Public Class Main
             CurrentSubject = Group_Creation_Subjects_txtName.Text
             OpenCards()
         Catch ex As Exception
-            ' On failure the Creation panel stays open and CurrentSubject is left unchanged.
+            ' On failure the user is told, the Creation panel stays open and CurrentSubject is left
+            ' unchanged.
             ErrorGive = ex
+            MsgBox("That Name Is Not Valid")
             Exit Sub
         End Try
     End Sub

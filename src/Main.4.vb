@@ -84,6 +84,10 @@ Partial Public Class Main
     End Sub
     Private Sub CreateCard()
         Try
+            If My.Computer.FileSystem.DirectoryExists("C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text) Then
+                MsgBox("That Name Is Not Valid")
+                Exit Sub
+            End If
             ' Windows accepts / and \ mixed, so this is the same folder as the paths built with /
             ' elsewhere.
             My.Computer.FileSystem.CreateDirectory("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & Group_Creation_Cards_txtName.Text)
@@ -100,6 +104,7 @@ Partial Public Class Main
             CurrentCard = Group_Creation_Cards_txtName.Text
             OpenCard()
         Catch ex As Exception
+            MsgBox("That Name Is Not Valid")
         End Try
     End Sub
     Private Sub DeleteCard()

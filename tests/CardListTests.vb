@@ -23,6 +23,20 @@ Public Class CardListTests
     End Sub
 
     <Fact>
+    Public Sub CreateWithTheNameOfACardSaysSoAndLeavesThatCard()
+        Dim Card As String = AddCard("Quiz", "What is a prime?")
+        Open("Ada Lovelace", "Maths")
+        Form.mnuNewCard.PerformClick()
+        WaitFor(Form.Group_Creation)
+        Form.Group_Creation_Cards_txtName.Text = "Quiz"
+        WaitFor(Form.Group_Creation)
+        Form.Group_Creation_Cards_cmdCreate.PerformClick()
+        Assert.Equal(1, Messages)
+        Assert.Equal("Quiz", File.ReadAllText(Card & "/Title.txt"))
+        Assert.Equal("What is a prime?", File.ReadAllText(Card & "/Info.txt"))
+    End Sub
+
+    <Fact>
     Public Sub OpenShowsTheCardAndMarksItAccessed()
         Dim Card As String = AddCard("Quiz", "What is a prime?")
         Open("Ada Lovelace", "Maths")
