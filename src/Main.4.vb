@@ -255,6 +255,7 @@ Partial Public Class Main
             Catch ex As Exception
                 MsgBox("There is an Issue With Your Image, Reverting Back to Default")
                 Group_Card_View_picImage.BackgroundImage = Thumb.BackgroundImage
+                CardImage = ""
                 ' Clearing the stored path means the next load shows the default image without
                 ' this message. The delete comes first because the write below appends.
                 My.Computer.FileSystem.DeleteFile("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Image.txt")
@@ -538,7 +539,7 @@ Partial Public Class Main
     Private Sub ClickRefresh()
         RefreshUsers()
         RefreshSubjects()
-        RefreshUsers()
+        RefreshCards()
     End Sub
     Private Sub SubjectCaption()
         Try
