@@ -43,7 +43,7 @@ Partial Class Main
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Context_Cards_Refresh As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Group_Card_Edit_Picture As System.Windows.Forms.PictureBox
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Context_Image_Style_Title As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuZoom As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Context_Image_Style As System.Windows.Forms.ContextMenuStrip

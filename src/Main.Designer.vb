@@ -6,13 +6,13 @@ Partial Class Main
     Friend WithEvents Group_Field As System.Windows.Forms.Panel
     Friend WithEvents Group_Users As System.Windows.Forms.GroupBox
     Friend WithEvents Home As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents SepY As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHomeTitle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SepL As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Edit As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents SepA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEditTitle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SepM As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents View As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents SepB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuViewTitle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SepN As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SepO As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents cmdNew As System.Windows.Forms.ToolStripButton

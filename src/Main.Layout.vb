@@ -8,7 +8,7 @@ Partial Public Class Main
         Me.Menu_Main = New System.Windows.Forms.ToolStrip()
         Me.SepD = New System.Windows.Forms.ToolStripSeparator()
         Me.Home = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.SepY = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuHomeTitle = New System.Windows.Forms.ToolStripMenuItem()
         Me.SepL = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuNew = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOpen = New System.Windows.Forms.ToolStripMenuItem()
@@ -17,7 +17,7 @@ Partial Public Class Main
         Me.mnuLogout = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem()
         Me.Edit = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.SepA = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuEditTitle = New System.Windows.Forms.ToolStripMenuItem()
         Me.SepM = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuUndo = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuRedo = New System.Windows.Forms.ToolStripMenuItem()
@@ -26,7 +26,7 @@ Partial Public Class Main
         Me.mnuCut = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuPaste = New System.Windows.Forms.ToolStripMenuItem()
         Me.View = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.SepB = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuViewTitle = New System.Windows.Forms.ToolStripMenuItem()
         Me.SepN = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuLargerImage = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
@@ -61,7 +61,7 @@ Partial Public Class Main
         Me.Group_Cards_lblTitle = New System.Windows.Forms.Label()
         Me.Group_Cards_Library = New System.Windows.Forms.ListBox()
         Me.Context_Cards = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.SepX = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Context_Cards_Title = New System.Windows.Forms.ToolStripMenuItem()
         Me.SepV = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuNewCard = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOpenCard = New System.Windows.Forms.ToolStripMenuItem()
@@ -81,7 +81,7 @@ Partial Public Class Main
         Me.Group_Subjects_lblTitle = New System.Windows.Forms.Label()
         Me.Group_Subjects_Library = New System.Windows.Forms.ListBox()
         Me.Context_Subject = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.SepC = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Context_Subject_Title = New System.Windows.Forms.ToolStripMenuItem()
         Me.SepI = New System.Windows.Forms.ToolStripSeparator()
         Me.Context_Subject_New = New System.Windows.Forms.ToolStripMenuItem()
         Me.Context_Subject_Open = New System.Windows.Forms.ToolStripMenuItem()
@@ -142,7 +142,7 @@ Partial Public Class Main
         Me.Group_Users_lblTitle = New System.Windows.Forms.Label()
         Me.Group_Users_Library = New System.Windows.Forms.ListBox()
         Me.Context_User = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.SepZ = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Context_User_Title = New System.Windows.Forms.ToolStripMenuItem()
         Me.SepH = New System.Windows.Forms.ToolStripSeparator()
         Me.Context_User_New = New System.Windows.Forms.ToolStripMenuItem()
         Me.Context_User_Open = New System.Windows.Forms.ToolStripMenuItem()
@@ -156,7 +156,7 @@ Partial Public Class Main
         Me.Group_Card_View = New System.Windows.Forms.Panel()
         Me.Group_Card_View_picImage = New System.Windows.Forms.PictureBox()
         Me.Context_Image_Style = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Context_Image_Style_Title = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuCenter = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStretch = New System.Windows.Forms.ToolStripMenuItem()
@@ -231,19 +231,19 @@ Partial Public Class Main
         '
         'Home
         '
-        Me.Home.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SepY, Me.SepL, Me.mnuNew, Me.mnuOpen, Me.mnuSave, Me.SepE, Me.mnuLogout, Me.mnuExit})
+        Me.Home.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHomeTitle, Me.SepL, Me.mnuNew, Me.mnuOpen, Me.mnuSave, Me.SepE, Me.mnuLogout, Me.mnuExit})
         Me.Home.Image = My.Resources.Resources.Home
         Me.Home.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.Home.Name = "Home"
         Me.Home.Size = New System.Drawing.Size(69, 22)
         Me.Home.Text = "Home"
         '
-        'SepY
+        'mnuHomeTitle
         '
-        Me.SepY.Image = My.Resources.Resources.Down
-        Me.SepY.Name = "SepY"
-        Me.SepY.Size = New System.Drawing.Size(162, 22)
-        Me.SepY.Text = "SelneRio"
+        Me.mnuHomeTitle.Image = My.Resources.Resources.Down
+        Me.mnuHomeTitle.Name = "mnuHomeTitle"
+        Me.mnuHomeTitle.Size = New System.Drawing.Size(162, 22)
+        Me.mnuHomeTitle.Text = "SelneRio"
         '
         'SepL
         '
@@ -292,19 +292,19 @@ Partial Public Class Main
         '
         'Edit
         '
-        Me.Edit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SepA, Me.SepM, Me.mnuUndo, Me.mnuRedo, Me.SepG, Me.mnuCopy, Me.mnuCut, Me.mnuPaste})
+        Me.Edit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuEditTitle, Me.SepM, Me.mnuUndo, Me.mnuRedo, Me.SepG, Me.mnuCopy, Me.mnuCut, Me.mnuPaste})
         Me.Edit.Image = My.Resources.Resources.Edit
         Me.Edit.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.Edit.Name = "Edit"
         Me.Edit.Size = New System.Drawing.Size(56, 22)
         Me.Edit.Text = "Edit"
         '
-        'SepA
+        'mnuEditTitle
         '
-        Me.SepA.Image = My.Resources.Resources.Down
-        Me.SepA.Name = "SepA"
-        Me.SepA.Size = New System.Drawing.Size(162, 22)
-        Me.SepA.Text = "SelneRio"
+        Me.mnuEditTitle.Image = My.Resources.Resources.Down
+        Me.mnuEditTitle.Name = "mnuEditTitle"
+        Me.mnuEditTitle.Size = New System.Drawing.Size(162, 22)
+        Me.mnuEditTitle.Text = "SelneRio"
         '
         'SepM
         '
@@ -353,19 +353,19 @@ Partial Public Class Main
         '
         'View
         '
-        Me.View.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SepB, Me.SepN, Me.mnuLargerImage, Me.ToolStripSeparator5, Me.mnuPreview, Me.mnuEdit})
+        Me.View.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuViewTitle, Me.SepN, Me.mnuLargerImage, Me.ToolStripSeparator5, Me.mnuPreview, Me.mnuEdit})
         Me.View.Image = My.Resources.Resources.View
         Me.View.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.View.Name = "View"
         Me.View.Size = New System.Drawing.Size(61, 22)
         Me.View.Text = "View"
         '
-        'SepB
+        'mnuViewTitle
         '
-        Me.SepB.Image = My.Resources.Resources.Down
-        Me.SepB.Name = "SepB"
-        Me.SepB.Size = New System.Drawing.Size(162, 22)
-        Me.SepB.Text = "SelneRio"
+        Me.mnuViewTitle.Image = My.Resources.Resources.Down
+        Me.mnuViewTitle.Name = "mnuViewTitle"
+        Me.mnuViewTitle.Size = New System.Drawing.Size(162, 22)
+        Me.mnuViewTitle.Text = "SelneRio"
         '
         'SepN
         '
@@ -654,16 +654,16 @@ Partial Public Class Main
         '
         'Context_Cards
         '
-        Me.Context_Cards.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SepX, Me.SepV, Me.mnuNewCard, Me.mnuOpenCard, Me.SepAA, Me.Context_Cards_Rename, Me.mnuDeleteCard, Me.ToolStripSeparator3, Me.Context_Cards_Refresh})
+        Me.Context_Cards.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Context_Cards_Title, Me.SepV, Me.mnuNewCard, Me.mnuOpenCard, Me.SepAA, Me.Context_Cards_Rename, Me.mnuDeleteCard, Me.ToolStripSeparator3, Me.Context_Cards_Refresh})
         Me.Context_Cards.Name = "Context_User"
         Me.Context_Cards.Size = New System.Drawing.Size(163, 154)
         '
-        'SepX
+        'Context_Cards_Title
         '
-        Me.SepX.Image = My.Resources.Resources.Down
-        Me.SepX.Name = "SepX"
-        Me.SepX.Size = New System.Drawing.Size(162, 22)
-        Me.SepX.Text = "SelneRio"
+        Me.Context_Cards_Title.Image = My.Resources.Resources.Down
+        Me.Context_Cards_Title.Name = "Context_Cards_Title"
+        Me.Context_Cards_Title.Size = New System.Drawing.Size(162, 22)
+        Me.Context_Cards_Title.Text = "SelneRio"
         '
         'SepV
         '
@@ -825,16 +825,16 @@ Partial Public Class Main
         '
         'Context_Subject
         '
-        Me.Context_Subject.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SepC, Me.SepI, Me.Context_Subject_New, Me.Context_Subject_Open, Me.SepK, Me.Context_Subject_Edit, Me.Context_Subject_Delete, Me.ToolStripSeparator2, Me.Context_Subject_Refresh})
+        Me.Context_Subject.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Context_Subject_Title, Me.SepI, Me.Context_Subject_New, Me.Context_Subject_Open, Me.SepK, Me.Context_Subject_Edit, Me.Context_Subject_Delete, Me.ToolStripSeparator2, Me.Context_Subject_Refresh})
         Me.Context_Subject.Name = "Context_User"
         Me.Context_Subject.Size = New System.Drawing.Size(163, 154)
         '
-        'SepC
+        'Context_Subject_Title
         '
-        Me.SepC.Image = My.Resources.Resources.Down
-        Me.SepC.Name = "SepC"
-        Me.SepC.Size = New System.Drawing.Size(162, 22)
-        Me.SepC.Text = "SelneRio"
+        Me.Context_Subject_Title.Image = My.Resources.Resources.Down
+        Me.Context_Subject_Title.Name = "Context_Subject_Title"
+        Me.Context_Subject_Title.Size = New System.Drawing.Size(162, 22)
+        Me.Context_Subject_Title.Text = "SelneRio"
         '
         'SepI
         '
@@ -1421,16 +1421,16 @@ Partial Public Class Main
         '
         'Context_User
         '
-        Me.Context_User.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SepZ, Me.SepH, Me.Context_User_New, Me.Context_User_Open, Me.SepJ, Me.Context_User_Edit, Me.Context_User_Delete, Me.ToolStripSeparator1, Me.Context_User_Refresh})
+        Me.Context_User.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Context_User_Title, Me.SepH, Me.Context_User_New, Me.Context_User_Open, Me.SepJ, Me.Context_User_Edit, Me.Context_User_Delete, Me.ToolStripSeparator1, Me.Context_User_Refresh})
         Me.Context_User.Name = "Context_User"
         Me.Context_User.Size = New System.Drawing.Size(163, 154)
         '
-        'SepZ
+        'Context_User_Title
         '
-        Me.SepZ.Image = My.Resources.Resources.Down
-        Me.SepZ.Name = "SepZ"
-        Me.SepZ.Size = New System.Drawing.Size(162, 22)
-        Me.SepZ.Text = "SelneRio"
+        Me.Context_User_Title.Image = My.Resources.Resources.Down
+        Me.Context_User_Title.Name = "Context_User_Title"
+        Me.Context_User_Title.Size = New System.Drawing.Size(162, 22)
+        Me.Context_User_Title.Text = "SelneRio"
         '
         'SepH
         '
@@ -1535,16 +1535,16 @@ Partial Public Class Main
         '
         'Context_Image_Style
         '
-        Me.Context_Image_Style.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripSeparator4, Me.mnuCenter, Me.mnuStretch, Me.mnuTile, Me.mnuZoom})
+        Me.Context_Image_Style.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Context_Image_Style_Title, Me.ToolStripSeparator4, Me.mnuCenter, Me.mnuStretch, Me.mnuTile, Me.mnuZoom})
         Me.Context_Image_Style.Name = "Context_User"
         Me.Context_Image_Style.Size = New System.Drawing.Size(163, 120)
         '
-        'ToolStripMenuItem1
+        'Context_Image_Style_Title
         '
-        Me.ToolStripMenuItem1.Image = My.Resources.Resources.Down
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(162, 22)
-        Me.ToolStripMenuItem1.Text = "SelneRio"
+        Me.Context_Image_Style_Title.Image = My.Resources.Resources.Down
+        Me.Context_Image_Style_Title.Name = "Context_Image_Style_Title"
+        Me.Context_Image_Style_Title.Size = New System.Drawing.Size(162, 22)
+        Me.Context_Image_Style_Title.Text = "SelneRio"
         '
         'ToolStripSeparator4
         '

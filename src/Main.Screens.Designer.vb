@@ -13,7 +13,7 @@ Partial Class Main
     Friend WithEvents Group_Users_lblInformation As System.Windows.Forms.Label
     Friend WithEvents Group_Users_lblTitle As System.Windows.Forms.Label
     Friend WithEvents Context_User As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents SepZ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Context_User_Title As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SepH As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Context_User_New As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Context_User_Open As System.Windows.Forms.ToolStripMenuItem
@@ -25,7 +25,7 @@ Partial Class Main
     Friend WithEvents Group_Subjects_Library As System.Windows.Forms.ListBox
     Friend WithEvents txtLoadZone As System.Windows.Forms.RichTextBox
     Friend WithEvents Context_Subject As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents SepC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Context_Subject_Title As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SepI As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Context_Subject_New As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Context_Subject_Open As System.Windows.Forms.ToolStripMenuItem
@@ -54,7 +54,7 @@ Partial Class Main
     Friend WithEvents Group_Creation_Cards_txtName As System.Windows.Forms.TextBox
     Friend WithEvents Group_Creation_Cards_lblInformation As System.Windows.Forms.Label
     Friend WithEvents Context_Cards As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents SepX As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Context_Cards_Title As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SepV As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuNewCard As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOpenCard As System.Windows.Forms.ToolStripMenuItem
