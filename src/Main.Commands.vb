@@ -19,7 +19,7 @@ Partial Public Class Main
             Group_Subjects_Library.Items.Clear()
             For Each path In paths
                 info = New System.IO.DirectoryInfo(path)
-                Group_Subjects_Library.Items.Add((info.Name))
+                Group_Subjects_Library.Items.Add(info.Name)
             Next
             ' The placeholder text must match the strings compared in AccessSubjects and
             ' RenameSubject.
@@ -122,7 +122,7 @@ Partial Public Class Main
             Group_Cards_Library.Items.Clear()
             For Each path In paths
                 info = New System.IO.DirectoryInfo(path)
-                Group_Cards_Library.Items.Add((info.Name))
+                Group_Cards_Library.Items.Add(info.Name)
             Next
             ' The placeholder text must match the strings compared in AccessCards and RenameCard.
             If Group_Cards_Library.Items.Count = 0 Then
@@ -215,34 +215,26 @@ Partial Public Class Main
     Private Sub GetTitle()
         FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Title.txt"
         Dim StreamReader As New StreamReader(FileName)
-        Dim Contents As String
-        Contents = StreamReader.ReadToEnd
+        CardTitle = StreamReader.ReadToEnd
         StreamReader.Close()
-        CardTitle = Contents
     End Sub
     Private Sub GetInfo()
         FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Info.txt"
         Dim StreamReader As New StreamReader(FileName)
-        Dim Contents As String
-        Contents = StreamReader.ReadToEnd
+        CardInfo = StreamReader.ReadToEnd
         StreamReader.Close()
-        CardInfo = Contents
     End Sub
     Private Sub GetContent()
         FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Content.txt"
         Dim StreamReader As New StreamReader(FileName)
-        Dim Contents As String
-        Contents = StreamReader.ReadToEnd
+        CardContent = StreamReader.ReadToEnd
         StreamReader.Close()
-        CardContent = Contents
     End Sub
     Private Sub GetImage()
         FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Image.txt"
         Dim StreamReader As New StreamReader(FileName)
-        Dim Contents As String
-        Contents = StreamReader.ReadToEnd
+        CardImage = StreamReader.ReadToEnd
         StreamReader.Close()
-        CardImage = Contents
         ' An empty path shows the default image.
         If CardImage = "" Then
             Group_Card_View_picImage.BackgroundImage = Thumb.BackgroundImage
@@ -269,10 +261,8 @@ Partial Public Class Main
         Try
             FileName = "C:/Veldetia/Revise/Users/" & CurrentUser & "/Subjects/" & CurrentSubject & "/" & CurrentCard & "/Style.txt"
             Dim StreamReader As New StreamReader(FileName)
-            Dim Contents As String
-            Contents = StreamReader.ReadToEnd
+            CardStyle = StreamReader.ReadToEnd
             StreamReader.Close()
-            CardStyle = Contents
             ' An empty style falls back to Zoom, the same as the default CreateCard writes.
             If CardStyle = "" Then
                 Group_Card_Edit_Picture.BackgroundImageLayout = ImageLayout.Zoom

@@ -36,9 +36,8 @@ Partial Public Class Main
                 Try
                     FileName = "C:\Veldetia\Revise\Installation\Files.txt"
                     Dim reader As New IO.StreamReader(FileName)
-                    Dim Stuff As String = reader.ReadToEnd
+                    txtLoadZone.Text = reader.ReadToEnd
                     reader.Close()
-                    txtLoadZone.Text = Stuff
                     LoadStage = 3
                     Group_Loading_Progress.Value = 70
                 Catch ex As Exception
@@ -521,7 +520,6 @@ Partial Public Class Main
     ''' CurrentUser holds.
     ''' </summary>
     Private Sub CreateUser()
-        Dim ErrorGive As Exception
         Try
             If My.Computer.FileSystem.DirectoryExists("C:/Veldetia/Revise/Users/" & Group_Creation_User_txtFirstName.Text & " " & Group_Creation_User_txtLastName.Text) Then
                 MsgBox("That Name Is Not Valid")
@@ -544,7 +542,6 @@ Partial Public Class Main
             OpenSubjects()
         Catch ex As Exception
             ' On any failure the user is told and the Creation panel stays open.
-            ErrorGive = ex
             MsgBox("Please Try Again")
             Exit Sub
         End Try
@@ -569,15 +566,14 @@ Partial Public Class Main
 #End Region
 #Region "User Refresh"
     Private Sub RefreshUsers()
-        Dim ErrorGive As Exception
         Try
             Group_Users_Caption.Visible = False
             ' GetDirectories runs before the list is cleared. If it throws, the old entries stay
             ' and the caption stays hidden.
             Dim UserDirectories() As String = Directory.GetDirectories("C:/Veldetia/Revise/Users")
             Group_Users_Library.Items.Clear()
-            For Each dInf As String In UserDirectories
-                Dim di As New DirectoryInfo(dInf)
+            For Each UserDirectory As String In UserDirectories
+                Dim di As New DirectoryInfo(UserDirectory)
                 Group_Users_Library.Items.Add(di.Name)
             Next
             If Group_Users_Library.Items.Count = 0 Then
@@ -587,7 +583,6 @@ Partial Public Class Main
             End If
             Exit Sub
         Catch ex As Exception
-            ErrorGive = ex
             Exit Sub
         End Try
     End Sub
@@ -681,7 +676,6 @@ Partial Public Class Main
     ''' Notes.txt", appended if the file already exists.
     ''' </summary>
     Private Sub CreateSubject()
-        Dim ErrorGive As Exception
         Try
             '//Create The Directory
             My.Computer.FileSystem.CreateDirectory("C:\Veldetia\Revise\Users\" & CurrentUser & "/Subjects/" & Group_Creation_Subjects_txtName.Text)
@@ -693,7 +687,6 @@ Partial Public Class Main
         Catch ex As Exception
             ' On failure the user is told, the Creation panel stays open and CurrentSubject is left
             ' unchanged.
-            ErrorGive = ex
             MsgBox("That Name Is Not Valid")
             Exit Sub
         End Try

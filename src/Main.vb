@@ -18,7 +18,7 @@ Partial Public Class Main
     Private CurrentCard As String = ""
 
     'Thread stuffs
-    Private LoadStage As Single = "0"
+    Private LoadStage As Single = 0
     Private FileName As String
 
     'Creation stuffs
